@@ -41,6 +41,38 @@ Partial Public Class frmMain
         buttonGraphic.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' The lesson starts on the first page: TreeView1's Tag holds the name of the current page's
+    ''' panel. The instructions dialog opens before the main window is shown.
+    ''' </summary>
+    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
+        TreeView1.Tag = TreeView1.Nodes(0).Nodes(0).Tag
+        TreeView1.ExpandAll()
+        frmUputstvo.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Moves the lesson on to the page node that follows TreeView1's Tag, walking roots and their
+    ''' direct children in order as Button6's handler does. On the last page it does nothing.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim pages As New List(Of TreeNode)
+        For Each root As TreeNode In TreeView1.Nodes
+            pages.Add(root)
+            pages.AddRange(root.Nodes.Cast(Of TreeNode))
+        Next
+        pages.RemoveAll(Function(node) node.Tag = "")
+        Dim current As Integer = pages.FindIndex(Function(node) node.Tag = TreeView1.Tag)
+        If current = pages.Count - 1 Then Return
+        Me.Controls.Find(TreeView1.Tag, True)(0).Visible = False
+        pnlC = Me.Controls.Find(pages(current + 1).Tag, True)(0)
+        pnlC.Visible = True
+        pnlC.Enabled = True
+        pnlC.BringToFront()
+        TreeView1.Tag = pnlC.Name
+        TreeView1.SelectedNode = pages(current + 1)
+    End Sub
+
     Private Sub frmMain_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' 17 is the length of the searched phrase: 9 letters, a space, then 7 letters. Moving
         ' SelectionStart to the end drops the selection so the bold text is not shown highlighted.
@@ -247,11 +279,11 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Hides every panel whose name was recorded in openPanels. It then reselects the node whose
-    ''' Tag equals TreeView1's Tag, searching roots and their direct children only. Then it swaps
-    ''' the buttons back.
+    ''' Hides every panel whose name was recorded in openPanels, forgets them, and shows the current
+    ''' page, TreeView1's Tag, enabled again. It then reselects the node whose Tag equals TreeView1's
+    ''' Tag, searching roots and their direct children only. Then it swaps the buttons back.
     ''' </summary>
-    Private Sub Button6_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button6_Click_1(sender As Object, e As EventArgs) Handles Button6.Click
         Dim pnls As Object
         For Each panel As String In openPanels
             pnls = Me.Controls.Find(panel, True)
@@ -259,6 +291,10 @@ Partial Public Class frmMain
             pnlC = pnls(0)
             pnlC.Visible = False
         Next
+        openPanels.Clear()
+        pnlC = Me.Controls.Find(TreeView1.Tag, True)(0)
+        pnlC.Visible = True
+        pnlC.Enabled = True
         For Each root As TreeNode In TreeView1.Nodes
             If root.Tag = TreeView1.Tag Then
                 TreeView1.SelectedNode = root
