@@ -23,14 +23,16 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub Button2_MouseEnter(sender As Object, e As EventArgs) Handles Button2.MouseEnter
         buttonGraphic = Graphics.FromHwnd(pnlBottom.Handle)
-        buttonGraphic.DrawLine(New Pen(New SolidBrush(Color.White), 2), New Point(Button2.Left - 5, Button2.Top - 5), New Point(Button2.Left - 5, Button2.Top + 5))
-        buttonGraphic.DrawLine(New Pen(New SolidBrush(Color.White), 2), New Point(Button2.Left - 5, Button2.Top - 5), New Point(Button2.Left + 10, Button2.Top - 5))
-        buttonGraphic.DrawLine(New Pen(New SolidBrush(Color.White), 2), New Point(Button2.Left - 5, Button2.Bottom + 5), New Point(Button2.Left - 5, Button2.Bottom - 5))
-        buttonGraphic.DrawLine(New Pen(New SolidBrush(Color.White), 2), New Point(Button2.Left - 5, Button2.Bottom + 5), New Point(Button2.Left + 10, Button2.Bottom + 5))
-        buttonGraphic.DrawLine(New Pen(New SolidBrush(Color.White), 2), New Point(Button2.Right + 5, Button2.Top - 5), New Point(Button2.Right + 5, Button2.Top + 5))
-        buttonGraphic.DrawLine(New Pen(New SolidBrush(Color.White), 2), New Point(Button2.Right + 5, Button2.Top - 5), New Point(Button2.Right - 10, Button2.Top - 5))
-        buttonGraphic.DrawLine(New Pen(New SolidBrush(Color.White), 2), New Point(Button2.Right + 5, Button2.Bottom + 5), New Point(Button2.Right + 5, Button2.Bottom - 5))
-        buttonGraphic.DrawLine(New Pen(New SolidBrush(Color.White), 2), New Point(Button2.Right + 5, Button2.Bottom + 5), New Point(Button2.Right - 10, Button2.Bottom + 5))
+        Dim bracketPen As New Pen(Color.White, 2)
+        buttonGraphic.DrawLine(bracketPen, New Point(Button2.Left - 5, Button2.Top - 5), New Point(Button2.Left - 5, Button2.Top + 5))
+        buttonGraphic.DrawLine(bracketPen, New Point(Button2.Left - 5, Button2.Top - 5), New Point(Button2.Left + 10, Button2.Top - 5))
+        buttonGraphic.DrawLine(bracketPen, New Point(Button2.Left - 5, Button2.Bottom + 5), New Point(Button2.Left - 5, Button2.Bottom - 5))
+        buttonGraphic.DrawLine(bracketPen, New Point(Button2.Left - 5, Button2.Bottom + 5), New Point(Button2.Left + 10, Button2.Bottom + 5))
+        buttonGraphic.DrawLine(bracketPen, New Point(Button2.Right + 5, Button2.Top - 5), New Point(Button2.Right + 5, Button2.Top + 5))
+        buttonGraphic.DrawLine(bracketPen, New Point(Button2.Right + 5, Button2.Top - 5), New Point(Button2.Right - 10, Button2.Top - 5))
+        buttonGraphic.DrawLine(bracketPen, New Point(Button2.Right + 5, Button2.Bottom + 5), New Point(Button2.Right + 5, Button2.Bottom - 5))
+        buttonGraphic.DrawLine(bracketPen, New Point(Button2.Right + 5, Button2.Bottom + 5), New Point(Button2.Right - 10, Button2.Bottom + 5))
+        bracketPen.Dispose()
     End Sub
     ''' <summary>
     ''' Clear fills the panel's whole client area with Tan, not just the brackets. This handler uses
@@ -205,7 +207,8 @@ Partial Public Class frmMain
     Private Sub pnlKorak1Zadatak1_Paint(sender As Object, e As PaintEventArgs) Handles pnlKorak1Zadatak1.Paint
         Dim g As Graphics = Graphics.FromHwnd(pnlKorak1Zadatak1.Handle)
         ' Underlines TextBox1 across its full width, 5 px below its bottom edge.
-        g.DrawLine(New Pen(Color.Black), New Point(TextBox1.Left, TextBox1.Top + TextBox1.Height + 5), New Point(TextBox1.Left + TextBox1.Width, TextBox1.Top + TextBox1.Height + 5))
+        g.DrawLine(Pens.Black, New Point(TextBox1.Left, TextBox1.Top + TextBox1.Height + 5), New Point(TextBox1.Left + TextBox1.Width, TextBox1.Top + TextBox1.Height + 5))
+        g.Dispose()
     End Sub
 
     Private Sub pnlChart_Paint(sender As Object, e As PaintEventArgs)
@@ -228,11 +231,15 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Label14_MouseEnter(sender As Object, e As EventArgs) Handles Label14.MouseEnter
+        Dim oldFont As Font = Me.Label14.Font
         Me.Label14.Font = New Font("Microsoft Sans Serif", 9.75F, FontStyle.Underline)
+        oldFont.Dispose()
     End Sub
 
     Private Sub Label14_MouseLeave(sender As Object, e As EventArgs) Handles Label14.MouseLeave
+        Dim oldFont As Font = Me.Label14.Font
         Me.Label14.Font = New Font("Microsoft Sans Serif", 9.75F, FontStyle.Regular)
+        oldFont.Dispose()
     End Sub
 
     ''' <summary>
