@@ -42,12 +42,14 @@ Public Class gChart
             For i As Integer = 0 To series.Length - 1
                 If series(i) Is Nothing Then Continue For
                 Dim points As Point() = series(i).Select(Function(p) New Point(origin.X + p.Key * stepSize, origin.Y - p.Value * stepSize)).ToArray()
-                If chartType = aType.lineChart AndAlso points.Length > 1 Then g.DrawLines(New Pen(colors(i), 2), points)
-                If dots Then
-                    For Each p As Point In points
-                        g.FillEllipse(New SolidBrush(colors(i)), p.X - 3, p.Y - 3, 7, 7)
-                    Next
-                End If
+                Using linePen As New Pen(colors(i), 2), dotBrush As New SolidBrush(colors(i))
+                    If chartType = aType.lineChart AndAlso points.Length > 1 Then g.DrawLines(linePen, points)
+                    If dots Then
+                        For Each p As Point In points
+                            g.FillEllipse(dotBrush, p.X - 3, p.Y - 3, 7, 7)
+                        Next
+                    End If
+                End Using
             Next
         End Using
         picture.Image = image
