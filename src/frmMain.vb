@@ -1,5 +1,3 @@
-Imports System.Windows.Forms.Keys
-Imports Nepromenljive.CApp
 Partial Public Class frmMain
 	Inherits System.Windows.Forms.Form
 
