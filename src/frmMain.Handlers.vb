@@ -291,11 +291,9 @@ Partial Public Class frmMain
     ''' Tag, searching roots and their direct children only. Then it swaps the buttons back.
     ''' </summary>
     Private Sub Button6_Click_1(sender As Object, e As EventArgs) Handles Button6.Click
-        Dim pnls As Object
         For Each panel As String In openPanels
-            pnls = Me.Controls.Find(panel, True)
             ' Assumes every recorded name still finds at least one control.
-            pnlC = pnls(0)
+            pnlC = Me.Controls.Find(panel, True)(0)
             pnlC.Visible = False
         Next
         openPanels.Clear()
